@@ -57,14 +57,17 @@ Public Class Driver
         Pump(150)
     End Sub
 
+    Public Sub MoveTo(ByVal point As Drawing.Point)
+        Xdo(String.Format("mousemove {0} {1}", point.X, point.Y))
+    End Sub
+
     ''' <summary>A left-button drag from a screen point through the given vertical moves.</summary>
     Public Sub Drag(ByVal start As Drawing.Point, ParamArray moves As Integer())
-        Xdo(String.Format("mousemove {0} {1}", start.X, start.Y))
+        MoveTo(start)
         Xdo("mousedown 1")
-        Dim y = start.Y
         For Each dy In moves
-            y += dy
-            Xdo(String.Format("mousemove {0} {1}", start.X, y))
+            start.Y += dy
+            MoveTo(start)
         Next
         Xdo("mouseup 1")
     End Sub

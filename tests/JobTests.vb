@@ -104,14 +104,14 @@ Public Class JobTests
             Dim eye = d.ScreenPoint("Panel1", 100, 100)
             d.Drag(eye, -9)
             Assert.Equal(1470, d.Reading())
-            d.Xdo(String.Format("mousemove {0} {1}", eye.X + 5, eye.Y))
+            d.MoveTo(New Drawing.Point(eye.X + 5, eye.Y))
             d.Xdo("click 4")
             Assert.Equal(1469, d.Reading())
             d.Xdo("click 5")
             d.Xdo("click 5")
             Assert.Equal(1471, d.Reading())
             d.Find(Of CheckBox)("UpsideDownCheckBox").Checked = True
-            d.Xdo(String.Format("mousemove {0} {1}", eye.X, eye.Y))
+            d.MoveTo(eye)
             d.Xdo("click 4")
             Assert.Equal(3000 - 1471 + 1, d.Reading())
         End Using
@@ -160,8 +160,7 @@ Public Class JobTests
         Using d As New Driver()
             d.Find(Of RadioButton)("PracticeRadio").Checked = True
             Dim box = d.Find(Of TextBox)("InputTextBox")
-            Dim spot = d.ScreenPoint("InputTextBox", 20, 20)
-            d.Xdo(String.Format("mousemove {0} {1}", spot.X, spot.Y))
+            d.MoveTo(d.ScreenPoint("InputTextBox", 20, 20))
             box.Select()
             box.SelectAll()
             Driver.Pump(50)
@@ -180,8 +179,7 @@ Public Class JobTests
             d.Find(Of RadioButton)("PracticeRadio").Checked = True
             Dim box = d.Find(Of TextBox)("InputTextBox")
             box.Text = d.Find(Of Label)("ReadingValueLabel").Text
-            Dim spot = d.ScreenPoint("InputTextBox", 20, 20)
-            d.Xdo(String.Format("mousemove {0} {1}", spot.X, spot.Y))
+            d.MoveTo(d.ScreenPoint("InputTextBox", 20, 20))
             box.Select()
             Driver.Pump(50)
             d.Xdo("key Return")
