@@ -161,9 +161,6 @@ Public Class JobTests
             d.Find(Of RadioButton)("PracticeRadio").Checked = True
             Dim box = d.Find(Of TextBox)("InputTextBox")
             d.MoveTo(d.ScreenPoint("InputTextBox", 20, 20))
-            box.Select()
-            box.SelectAll()
-            Driver.Pump(50)
             Dim keys = {"1", "a", "7", "5", "2"}
             Dim shown = {"1.000", "1.000", "1.700", "1.750", "1.752"}
             For i = 0 To 4
@@ -180,8 +177,6 @@ Public Class JobTests
             Dim box = d.Find(Of TextBox)("InputTextBox")
             box.Text = d.Find(Of Label)("ReadingValueLabel").Text
             d.MoveTo(d.ScreenPoint("InputTextBox", 20, 20))
-            box.Select()
-            Driver.Pump(50)
             d.Xdo("key Return")
             Dim result = d.Find(Of Label)("ResultLabel")
             Assert.Equal("Right!, Exact=" & box.Text, result.Text)
