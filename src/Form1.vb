@@ -307,8 +307,9 @@ Public Class Form1
     End Sub
 
     Private Sub InputTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles InputTextBox.KeyUp
-        ' Backspace is skipped so digits can be erased without the text being rebuilt at once.
-        If e.KeyCode <> Keys.Back Then
+        ' Backspace is skipped so digits can be erased without the text being rebuilt at once,
+        ' and an empty box is skipped as it holds no number to rebuild.
+        If e.KeyCode <> Keys.Back And InputTextBox.Text <> "" Then
             ' Reformats raw digits into metres with three decimals: "01" becomes 0.100, "17"
             ' becomes 1.700, "175" becomes 1.750 and "1752" becomes 1.752. The selection is then
             ' put on the digits still to be typed, so the next key overwrites them.

@@ -167,6 +167,10 @@ Public Class JobTests
                 d.Xdo("type " & keys(i))
                 Assert.Equal(shown(i), box.Text)
             Next
+            ' Keys other than Backspace, released on a box that Backspace has emptied.
+            d.Xdo("key BackSpace BackSpace BackSpace BackSpace BackSpace Right shift")
+            Assert.Equal("", box.Text)
+            Assert.False(d.Form.IsDisposed)
         End Using
     End Sub
 
