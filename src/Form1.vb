@@ -37,7 +37,7 @@ Public Class Form1
     End Sub
 
     'LearnGroup controls start here ------------------------------------------------------------------------------------------------------------------------------
-    Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles EStafSmallPic.MouseDown
+    Private Sub EStafSmallPic_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles EStafSmallPic.MouseDown
         ' Offset between the pointer and the staff top. Both terms are taken relative to the form
         ' top, so the form's own position cancels and the grab point stays under the pointer.
         MousePosAdd = MousePosition.Y - Me.Top - EStafSmallPic.Top 'Adjust mouse reading to the mouse being on the center of the staff
