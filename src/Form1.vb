@@ -300,7 +300,7 @@ Public Class Form1
     'Input Texbox control
     Private Sub InputTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles InputTextBox.KeyPress
         ' Lets only digits, Enter and Backspace through, and clears the last result on every key.
-        If CStr(e.KeyChar) <> "1" And CStr(e.KeyChar) <> "2" And CStr(e.KeyChar) <> "3" And CStr(e.KeyChar) <> "4" And CStr(e.KeyChar) <> "5" And CStr(e.KeyChar) <> "6" And CStr(e.KeyChar) <> "7" And CStr(e.KeyChar) <> "8" And CStr(e.KeyChar) <> "9" And CStr(e.KeyChar) <> "0" And e.KeyChar <> Convert.ToChar(Keys.Return) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
+        If e.KeyChar <> "1" And e.KeyChar <> "2" And e.KeyChar <> "3" And e.KeyChar <> "4" And e.KeyChar <> "5" And e.KeyChar <> "6" And e.KeyChar <> "7" And e.KeyChar <> "8" And e.KeyChar <> "9" And e.KeyChar <> "0" And e.KeyChar <> Convert.ToChar(Keys.Return) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.KeyChar = ""
         End If
         ResultLabel.Text = ""
