@@ -87,19 +87,19 @@ Public Class Form1
     Private Sub GoUp(ByVal Stp As Integer)
         ' Same bounds as CheckButtonsAbility, so a button is disabled before its step would be
         ' refused.
-        If ReadingValue + 1 * Stp <= 3000 Then
+        If ReadingValue + Stp <= 3000 Then
 
             If UpsideDownCheckBox.Checked = False Then
                 ' The zoomed view moves 3 px per mm, so a 10 mm step moves it 30 px.
                 ZoomedStafPic.Top = ZoomedStafPic.Top + Stp * 3
-                ReadingValue = ReadingValue + 1 * Stp
+                ReadingValue = ReadingValue + Stp
                 ReadingValueLabel.Text = FormatNumber(ReadingValue / 1000, 3)
                 ' The small staff moves 0.3 px per mm: a reading of 3000 puts its top at 300, and
                 ' 0 puts it at -600.
                 EStafSmallPic.Top = (ReadingValue - 3000) / 3000 * 900 + 300
             Else
                 ZoomedStafPic.Top = ZoomedStafPic.Top - Stp * 3
-                ReadingValue = ReadingValue + 1 * Stp
+                ReadingValue = ReadingValue + Stp
                 ReadingValueLabel.Text = FormatNumber(ReadingValue / 1000, 3)
                 ' Placed from the upright value 3000 - ReadingValue; for example, a reading of
                 ' 1000 puts the staff top at 0. The zoomed image moves the opposite way to the
@@ -117,16 +117,16 @@ Public Class Form1
     End Sub
 
     Private Sub GoDown(ByVal Stp As Integer)
-        If ReadingValue - 1 * Stp >= 0 Then
+        If ReadingValue - Stp >= 0 Then
 
             If UpsideDownCheckBox.Checked = False Then
                 ZoomedStafPic.Top = ZoomedStafPic.Top - Stp * 3
-                ReadingValue = ReadingValue - 1 * Stp
+                ReadingValue = ReadingValue - Stp
                 ReadingValueLabel.Text = FormatNumber(ReadingValue / 1000, 3)
                 EStafSmallPic.Top = (ReadingValue - 3000) / 3000 * 900 + 300
             Else
                 ZoomedStafPic.Top = ZoomedStafPic.Top + Stp * 3
-                ReadingValue = ReadingValue - 1 * Stp
+                ReadingValue = ReadingValue - Stp
                 ReadingValueLabel.Text = FormatNumber(ReadingValue / 1000, 3)
                 EStafSmallPic.Top = (0 - ReadingValue) / 3000 * 900 + 300
             End If
@@ -519,12 +519,12 @@ Public Class Form1
         End If
         ' TimerSerial / 180 * 3.14 turns the 0..360 counter into roughly radians, so there is one
         ' sway per about 361 ticks. The sway is scaled to 7 px below.
-        SinValueH = (Math.Sin((TimerSerial) / 180 * 3.14)) * 1 'Vital Sign Horizental
+        SinValueH = Math.Sin(TimerSerial / 180 * 3.14) 'Vital Sign Horizental
 
         ' Uses a different rate and offset from the horizontal sway, so the two motions drift
         ' against each other. At 3 px per mm, the 3 px amplitude is about 1 mm of apparent
         ' reading.
-        SinValueV = (Math.Sin((TimerSerial * 1.7657864 + 25) / 180 * 3.14)) 'Vital Sign Vertical
+        SinValueV = Math.Sin((TimerSerial * 1.7657864 + 25) / 180 * 3.14) 'Vital Sign Vertical
 
         If StopMovementCheckBox.Checked = True Then
             SinValueH = 0
