@@ -267,14 +267,14 @@ Public Class Form1
 
     'check
     Private Sub CheckInput()
-        Dim Error1 As Double = 2
+        Dim AllowedError As Double = 2
         ' An empty box is treated as 0.000 and that value is written back into it.
         If InputTextBox.Text = "" Then
             InputTextBox.Text = "0.000"
         End If
         ' Accepts answers within 2 mm either side, inclusive. With a reading of 1752, answers from
         ' 1.750 to 1.754 pass.
-        If InputTextBox.Text * 1000 >= ReadingValue - Error1 And InputTextBox.Text * 1000 <= ReadingValue + Error1 Then
+        If InputTextBox.Text * 1000 >= ReadingValue - AllowedError And InputTextBox.Text * 1000 <= ReadingValue + AllowedError Then
             ResultLabel.ForeColor = Color.Green
             ResultLabel.Text = "Right!, Exact=" & FormatNumber(ReadingValue / 1000, 3)
             TryaValueButton.Select()
